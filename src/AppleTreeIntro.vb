@@ -1,0 +1,22 @@
+Public Class AppleTreeIntro
+
+    Private Sub AppleTreeIntro_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Pictures overlap; any person other than 1 or 2 leaves both visible and lblname reading
+        ' "name".
+        If person = 1 Then
+            lblname.Text = "Anna,"
+            pbanna.Visible = True
+            pbjean.Visible = False
+        ElseIf person = 2 Then
+            lblname.Text = "Jean,"
+            pbanna.Visible = False
+            pbjean.Visible = True
+        End If
+
+    End Sub
+
+    Private Sub btngo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btngo.Click
+        Me.Hide()
+        AppleTree.Show()
+    End Sub
+End Class
