@@ -1,0 +1,288 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class SecretDoorLevel3
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.btnsecretdoor = New System.Windows.Forms.Button()
+        Me.btntry = New System.Windows.Forms.Button()
+        Me.gblocks = New System.Windows.Forms.GroupBox()
+        Me.lock3 = New System.Windows.Forms.PictureBox()
+        Me.lock2 = New System.Windows.Forms.PictureBox()
+        Me.lock4 = New System.Windows.Forms.PictureBox()
+        Me.pbopen = New System.Windows.Forms.PictureBox()
+        Me.lock1 = New System.Windows.Forms.PictureBox()
+        Me.rblock3 = New System.Windows.Forms.RadioButton()
+        Me.rblock2 = New System.Windows.Forms.RadioButton()
+        Me.rblock1 = New System.Windows.Forms.RadioButton()
+        Me.btnanswer = New System.Windows.Forms.Button()
+        Me.lbltop = New System.Windows.Forms.Label()
+        Me.lblbottom = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        Me.Timer2 = New System.Windows.Forms.Timer(Me.components)
+        Me.Timer3 = New System.Windows.Forms.Timer(Me.components)
+        Me.Timer4 = New System.Windows.Forms.Timer(Me.components)
+        Me.Timer5 = New System.Windows.Forms.Timer(Me.components)
+        Me.gblocks.SuspendLayout()
+        CType(Me.lock3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lock2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lock4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.pbopen, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lock1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'btnsecretdoor
+        '
+        Me.btnsecretdoor.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btnsecretdoor.Font = New System.Drawing.Font("Futura Md BT", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnsecretdoor.Location = New System.Drawing.Point(707, 465)
+        Me.btnsecretdoor.Name = "btnsecretdoor"
+        Me.btnsecretdoor.Size = New System.Drawing.Size(122, 101)
+        Me.btnsecretdoor.TabIndex = 39
+        Me.btnsecretdoor.Text = "Back to The Secret Door Game"
+        Me.btnsecretdoor.UseVisualStyleBackColor = False
+        '
+        'btntry
+        '
+        Me.btntry.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btntry.Font = New System.Drawing.Font("Futura Md BT", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btntry.Location = New System.Drawing.Point(707, 358)
+        Me.btntry.Name = "btntry"
+        Me.btntry.Size = New System.Drawing.Size(122, 101)
+        Me.btntry.TabIndex = 38
+        Me.btntry.Text = "Try Another Question"
+        Me.btntry.UseVisualStyleBackColor = False
+        '
+        'gblocks
+        '
+        Me.gblocks.BackgroundImage = My.Resources.Resources.lock5a
+        Me.gblocks.Controls.Add(Me.lock3)
+        Me.gblocks.Controls.Add(Me.lock2)
+        Me.gblocks.Controls.Add(Me.lock4)
+        Me.gblocks.Controls.Add(Me.pbopen)
+        Me.gblocks.Controls.Add(Me.lock1)
+        Me.gblocks.Controls.Add(Me.rblock3)
+        Me.gblocks.Controls.Add(Me.rblock2)
+        Me.gblocks.Controls.Add(Me.rblock1)
+        Me.gblocks.Font = New System.Drawing.Font("Futura Md BT", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.gblocks.ForeColor = System.Drawing.Color.Black
+        Me.gblocks.Location = New System.Drawing.Point(186, 230)
+        Me.gblocks.Name = "gblocks"
+        Me.gblocks.Size = New System.Drawing.Size(390, 389)
+        Me.gblocks.TabIndex = 37
+        Me.gblocks.TabStop = False
+        Me.gblocks.Text = "Mixed Number Combinations"
+        '
+        'lock3
+        '
+        Me.lock3.BackgroundImage = My.Resources.Resources.l3lock3
+        Me.lock3.Location = New System.Drawing.Point(139, 192)
+        Me.lock3.Name = "lock3"
+        Me.lock3.Size = New System.Drawing.Size(121, 117)
+        Me.lock3.TabIndex = 47
+        Me.lock3.TabStop = False
+        '
+        'lock2
+        '
+        Me.lock2.BackgroundImage = My.Resources.Resources.l3lock2
+        Me.lock2.Location = New System.Drawing.Point(143, 192)
+        Me.lock2.Name = "lock2"
+        Me.lock2.Size = New System.Drawing.Size(114, 117)
+        Me.lock2.TabIndex = 40
+        Me.lock2.TabStop = False
+        '
+        'lock4
+        '
+        Me.lock4.BackgroundImage = My.Resources.Resources.l3lock4
+        Me.lock4.Location = New System.Drawing.Point(139, 192)
+        Me.lock4.Name = "lock4"
+        Me.lock4.Size = New System.Drawing.Size(118, 117)
+        Me.lock4.TabIndex = 48
+        Me.lock4.TabStop = False
+        '
+        'pbopen
+        '
+        Me.pbopen.BackgroundImage = My.Resources.Resources.l3unlock
+        Me.pbopen.Location = New System.Drawing.Point(0, 91)
+        Me.pbopen.Name = "pbopen"
+        Me.pbopen.Size = New System.Drawing.Size(390, 298)
+        Me.pbopen.TabIndex = 49
+        Me.pbopen.TabStop = False
+        '
+        'lock1
+        '
+        Me.lock1.BackgroundImage = My.Resources.Resources.l3lock1
+        Me.lock1.Location = New System.Drawing.Point(136, 192)
+        Me.lock1.Name = "lock1"
+        Me.lock1.Size = New System.Drawing.Size(121, 117)
+        Me.lock1.TabIndex = 50
+        Me.lock1.TabStop = False
+        '
+        'rblock3
+        '
+        Me.rblock3.AutoSize = True
+        Me.rblock3.Location = New System.Drawing.Point(264, 24)
+        Me.rblock3.Name = "rblock3"
+        Me.rblock3.Size = New System.Drawing.Size(43, 29)
+        Me.rblock3.TabIndex = 2
+        Me.rblock3.TabStop = True
+        Me.rblock3.Text = "3"
+        Me.rblock3.UseVisualStyleBackColor = True
+        '
+        'rblock2
+        '
+        Me.rblock2.AutoSize = True
+        Me.rblock2.Location = New System.Drawing.Point(135, 24)
+        Me.rblock2.Name = "rblock2"
+        Me.rblock2.Size = New System.Drawing.Size(43, 29)
+        Me.rblock2.TabIndex = 1
+        Me.rblock2.TabStop = True
+        Me.rblock2.Text = "2"
+        Me.rblock2.UseVisualStyleBackColor = True
+        '
+        'rblock1
+        '
+        Me.rblock1.AutoSize = True
+        Me.rblock1.Location = New System.Drawing.Point(6, 24)
+        Me.rblock1.Name = "rblock1"
+        Me.rblock1.Size = New System.Drawing.Size(43, 29)
+        Me.rblock1.TabIndex = 0
+        Me.rblock1.TabStop = True
+        Me.rblock1.Text = "1"
+        Me.rblock1.UseVisualStyleBackColor = True
+        '
+        'btnanswer
+        '
+        Me.btnanswer.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.btnanswer.Font = New System.Drawing.Font("Futura Md BT", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnanswer.Location = New System.Drawing.Point(707, 254)
+        Me.btnanswer.Name = "btnanswer"
+        Me.btnanswer.Size = New System.Drawing.Size(122, 101)
+        Me.btnanswer.TabIndex = 36
+        Me.btnanswer.Text = "Check Answer"
+        Me.btnanswer.UseVisualStyleBackColor = False
+        '
+        'lbltop
+        '
+        Me.lbltop.AutoSize = True
+        Me.lbltop.Font = New System.Drawing.Font("Futura Md BT", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lbltop.Location = New System.Drawing.Point(440, 126)
+        Me.lbltop.Name = "lbltop"
+        Me.lbltop.Size = New System.Drawing.Size(19, 25)
+        Me.lbltop.TabIndex = 34
+        Me.lbltop.Text = "t"
+        '
+        'lblbottom
+        '
+        Me.lblbottom.AutoSize = True
+        Me.lblbottom.Font = New System.Drawing.Font("Futura Md BT", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblbottom.Location = New System.Drawing.Point(438, 154)
+        Me.lblbottom.Name = "lblbottom"
+        Me.lblbottom.Size = New System.Drawing.Size(26, 25)
+        Me.lblbottom.TabIndex = 33
+        Me.lblbottom.Text = "b"
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Font = New System.Drawing.Font("Futura Md BT", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Location = New System.Drawing.Point(450, 37)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(88, 25)
+        Me.Label1.TabIndex = 22
+        Me.Label1.Text = "Level 3"
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Font = New System.Drawing.Font("Futura Md BT", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label2.Location = New System.Drawing.Point(148, 79)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(685, 125)
+        Me.Label2.TabIndex = 31
+        Me.Label2.Text = "On the last secret door the lock shows an improper fraction." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "To open the door you must turn the lock" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "___ times." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Choose the mixed number that will open the secret door." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Timer1
+        '
+        '
+        'Timer2
+        '
+        '
+        'Timer3
+        '
+        '
+        'Timer4
+        '
+        '
+        'Timer5
+        '
+        '
+        'SecretDoorLevel3
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.ClientSize = New System.Drawing.Size(992, 666)
+        Me.Controls.Add(Me.btnsecretdoor)
+        Me.Controls.Add(Me.btntry)
+        Me.Controls.Add(Me.gblocks)
+        Me.Controls.Add(Me.btnanswer)
+        Me.Controls.Add(Me.lbltop)
+        Me.Controls.Add(Me.lblbottom)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.Label2)
+        Me.Name = "SecretDoorLevel3"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "SecretDoorLevel3"
+        Me.gblocks.ResumeLayout(False)
+        Me.gblocks.PerformLayout()
+        CType(Me.lock3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lock2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lock4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.pbopen, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lock1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents btnsecretdoor As System.Windows.Forms.Button
+    Friend WithEvents btntry As System.Windows.Forms.Button
+    Friend WithEvents gblocks As System.Windows.Forms.GroupBox
+    Friend WithEvents lock3 As System.Windows.Forms.PictureBox
+    Friend WithEvents lock2 As System.Windows.Forms.PictureBox
+    Friend WithEvents lock4 As System.Windows.Forms.PictureBox
+    Friend WithEvents pbopen As System.Windows.Forms.PictureBox
+    Friend WithEvents lock1 As System.Windows.Forms.PictureBox
+    Friend WithEvents rblock3 As System.Windows.Forms.RadioButton
+    Friend WithEvents rblock2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rblock1 As System.Windows.Forms.RadioButton
+    Friend WithEvents btnanswer As System.Windows.Forms.Button
+    Friend WithEvents lbltop As System.Windows.Forms.Label
+    Friend WithEvents lblbottom As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents Timer3 As System.Windows.Forms.Timer
+    Friend WithEvents Timer4 As System.Windows.Forms.Timer
+    Friend WithEvents Timer5 As System.Windows.Forms.Timer
+End Class
