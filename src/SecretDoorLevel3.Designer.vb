@@ -33,6 +33,7 @@ Partial Class SecretDoorLevel3
         Me.rblock1 = New System.Windows.Forms.RadioButton()
         Me.btnanswer = New System.Windows.Forms.Button()
         Me.lbltop = New System.Windows.Forms.Label()
+        Me.Label3 = New System.Windows.Forms.Label()
         Me.lblbottom = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
@@ -184,17 +185,27 @@ Partial Class SecretDoorLevel3
         '
         Me.lbltop.AutoSize = True
         Me.lbltop.Font = New System.Drawing.Font("Futura Md BT", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lbltop.Location = New System.Drawing.Point(440, 126)
+        Me.lbltop.Location = New System.Drawing.Point(95, 330)
         Me.lbltop.Name = "lbltop"
         Me.lbltop.Size = New System.Drawing.Size(19, 25)
         Me.lbltop.TabIndex = 34
         Me.lbltop.Text = "t"
         '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Font = New System.Drawing.Font("Futura Md BT", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label3.Location = New System.Drawing.Point(85, 335)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(45, 25)
+        Me.Label3.TabIndex = 32
+        Me.Label3.Text = "___"
+        '
         'lblbottom
         '
         Me.lblbottom.AutoSize = True
         Me.lblbottom.Font = New System.Drawing.Font("Futura Md BT", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblbottom.Location = New System.Drawing.Point(438, 154)
+        Me.lblbottom.Location = New System.Drawing.Point(95, 362)
         Me.lblbottom.Name = "lblbottom"
         Me.lblbottom.Size = New System.Drawing.Size(26, 25)
         Me.lblbottom.TabIndex = 33
@@ -218,7 +229,7 @@ Partial Class SecretDoorLevel3
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(685, 125)
         Me.Label2.TabIndex = 31
-        Me.Label2.Text = "On the last secret door the lock shows an improper fraction." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "To open the door you must turn the lock" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "___ times." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Choose the mixed number that will open the secret door." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        Me.Label2.Text = "On the last secret door there is a combination lock." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "To open the door you must turn the lock the number of times" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "that the improper fraction beside the lock shows." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Choose the mixed number that will open the secret door." & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
         Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'Timer1
@@ -247,6 +258,7 @@ Partial Class SecretDoorLevel3
         Me.Controls.Add(Me.gblocks)
         Me.Controls.Add(Me.btnanswer)
         Me.Controls.Add(Me.lbltop)
+        Me.Controls.Add(Me.Label3)
         Me.Controls.Add(Me.lblbottom)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Label2)
@@ -277,6 +289,7 @@ Partial Class SecretDoorLevel3
     Friend WithEvents rblock1 As System.Windows.Forms.RadioButton
     Friend WithEvents btnanswer As System.Windows.Forms.Button
     Friend WithEvents lbltop As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents lblbottom As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
