@@ -1,5 +1,5 @@
 Public Class WizardIntro
-    Dim WizardInto2 As New WizardIntro2
+    Dim WizardIntro2 As New WizardIntro2
 
     ''' <summary>
     ''' Any person value other than 1 or 2 leaves the designer text "name" in the label.
