@@ -44,6 +44,12 @@ Public MustInherit Class FormTest
         Return texts
     End Function
 
+    ''' <summary>The value of a fraction such as "3/4".</summary>
+    Protected Shared Function Value(fraction As String) As Double
+        Dim p = fraction.Split("/"c)
+        Return CDbl(p(0)) / CDbl(p(1))
+    End Function
+
     ''' <summary>Lets the form timers run until done is true (at most ten seconds).</summary>
     Protected Shared Sub WaitUntil(done As Func(Of Boolean))
         Dim deadline = Date.Now.AddSeconds(10)

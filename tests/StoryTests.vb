@@ -60,9 +60,7 @@ Public Class StoryTests
         Dim sides = statement.Split({" = ", " > "}, StringSplitOptions.None)
         Dim values = sides.Select(Function(s)
                                       Dim parts = s.Split({"  "}, StringSplitOptions.None)
-                                      Dim fraction = parts.Last().Split("/"c)
-                                      Dim whole = If(parts.Length = 2, CInt(parts(0)), 0)
-                                      Return whole + CDbl(fraction(0)) / CDbl(fraction(1))
+                                      Return If(parts.Length = 2, CInt(parts(0)), 0) + Value(parts.Last())
                                   End Function).ToArray()
         Return If(statement.Contains(" > "), values(0) > values(1), Math.Abs(values(0) - values(1)) < 0.000001)
     End Function

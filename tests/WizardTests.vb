@@ -10,11 +10,6 @@ Public Class WizardTests
         End Get
     End Property
 
-    Private Shared Function Value(fraction As String) As Double
-        Dim p = fraction.Split("/"c)
-        Return CDbl(p(0)) / CDbl(p(1))
-    End Function
-
     ''' <summary>Opens a level from the Wizard menu as the player does.</summary>
     Private Shared Function Open(Of T As Form)(pick As Func(Of Wizard, Button)) As T
         Menu.Show()
