@@ -93,17 +93,17 @@ Public Class MixedImproperLesson3
     Private Sub btncheck_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncheck.Click
 
         If check = 1 Then
-            If n2.Text = ans1 Then
+            If n2.Text = CStr(ans1) Then
                 MsgBox("GREAT WORK!")
             Else
                 MsgBox("Sorry, that was incorrect.")
             End If
         ElseIf check = 2 Then
-            If w2.Text = ans1 And n2.Text = ans2 Then
+            If w2.Text = CStr(ans1) And n2.Text = CStr(ans2) Then
                 MsgBox("GREAT WORK! You got both answers correct!")
-            ElseIf w2.Text = ans1 Then
+            ElseIf w2.Text = CStr(ans1) Then
                 MsgBox("Almost, you got the whole number correct, but the numerator is not correct.")
-            ElseIf n2.Text = ans2 Then
+            ElseIf n2.Text = CStr(ans2) Then
                 MsgBox("Almost, you got the numerator correct, but the whole number is not correct.")
             Else
                 MsgBox("Sorry, that is incorrect.")

@@ -114,6 +114,12 @@ Public Class SecretDoorLevel1
 
         'Counter starter for animation
         anim = 0
+        'stops an animation that is still running
+        Timer1.Enabled = False
+        Timer2.Enabled = False
+        Timer3.Enabled = False
+        Timer4.Enabled = False
+        Timer5.Enabled = False
 
         'Extra random picks between 3 possible numbers
         extra = Int((3 * Rnd()) + 1)

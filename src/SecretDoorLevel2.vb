@@ -125,6 +125,12 @@ Public Class SecretDoorLevel2
         pbopen.Visible = False
         'hides pictureboxes
         anim = 0
+        Timer1.Enabled = False
+        Timer2.Enabled = False
+        Timer3.Enabled = False
+        Timer4.Enabled = False
+        Timer5.Enabled = False
+        'stops animation
         extra1 = Int(Rnd() * 3) + 1
         If extra1 = 1 Then
             den1 = 5

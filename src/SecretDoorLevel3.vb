@@ -33,6 +33,11 @@ Public Class SecretDoorLevel3
         lock4.Visible = False
         pbopen.Visible = False
         anim = 0
+        Timer1.Enabled = False
+        Timer2.Enabled = False
+        Timer3.Enabled = False
+        Timer4.Enabled = False
+        Timer5.Enabled = False
 
         den = Int((3 * Rnd()) + 4)
         remainder = Int(((den - 1) * Rnd()) + 1)

@@ -219,9 +219,10 @@ Public Class WizardLevel1
             ' The button text is what btnanswer_Click grades, so it must be set from the same
             ' string that picks the picture.
             btnlargest.Text = water1
-            ' Hiding the radio button takes the placed cup out of the visible choices. Its Checked
-            ' state is left as it was.
+            ' Hiding and unchecking the radio button takes the placed cup out of the choices, so
+            ' the next place button asks for a new cup.
             rbcup1.Visible = False
+            rbcup1.Checked = False
             ' The a boxes sit in the Largest column (x = 161 in the designer). Each of the 13
             ' strings any answer set can produce has its own box here; a string not in this list
             ' would show no picture.
@@ -270,6 +271,7 @@ Public Class WizardLevel1
         ElseIf rbcup2.Checked = True Then
             btnlargest.Text = water2
             rbcup2.Visible = False
+            rbcup2.Checked = False
             If water2 = "1/6" Then
                 a16.Visible = True
 
@@ -313,6 +315,7 @@ Public Class WizardLevel1
         ElseIf rbcup3.Checked = True Then
             btnlargest.Text = water3
             rbcup3.Visible = False
+            rbcup3.Checked = False
             If water3 = "1/6" Then
                 a16.Visible = True
 
@@ -383,6 +386,7 @@ Public Class WizardLevel1
         If rbcup1.Checked = True Then
             btnmedium.Text = water1
             rbcup1.Visible = False
+            rbcup1.Checked = False
             If water1 = "1/6" Then
                 b16.Visible = True
 
@@ -427,6 +431,7 @@ Public Class WizardLevel1
         ElseIf rbcup2.Checked = True Then
             btnmedium.Text = water2
             rbcup2.Visible = False
+            rbcup2.Checked = False
             If water2 = "1/6" Then
                 b16.Visible = True
 
@@ -470,6 +475,7 @@ Public Class WizardLevel1
         ElseIf rbcup3.Checked = True Then
             btnmedium.Text = water3
             rbcup3.Visible = False
+            rbcup3.Checked = False
             If water3 = "1/6" Then
                 b16.Visible = True
 
@@ -538,6 +544,7 @@ Public Class WizardLevel1
         If rbcup1.Checked = True Then
             btnsmallest.Text = water1
             rbcup1.Visible = False
+            rbcup1.Checked = False
             If water1 = "1/6" Then
                 c16.Visible = True
 
@@ -582,6 +589,7 @@ Public Class WizardLevel1
         ElseIf rbcup2.Checked = True Then
             btnsmallest.Text = water2
             rbcup2.Visible = False
+            rbcup2.Checked = False
             If water2 = "1/6" Then
                 c16.Visible = True
 
@@ -625,6 +633,7 @@ Public Class WizardLevel1
         ElseIf rbcup3.Checked = True Then
             btnsmallest.Text = water3
             rbcup3.Visible = False
+            rbcup3.Checked = False
             If water3 = "1/6" Then
                 c16.Visible = True
 

@@ -168,12 +168,15 @@ onwards:
         If rbcup1.Checked = True Then
             btnlargest.Text = water1
             rbcup1.Visible = False
+            rbcup1.Checked = False
         ElseIf rbcup2.Checked = True Then
             btnlargest.Text = water2
             rbcup2.Visible = False
+            rbcup2.Checked = False
         ElseIf rbcup3.Checked = True Then
             btnlargest.Text = water3
             rbcup3.Visible = False
+            rbcup3.Checked = False
         Else
             MsgBox("Please choose a cup first.")
         End If
@@ -183,12 +186,15 @@ onwards:
         If rbcup1.Checked = True Then
             btnmedium.Text = water1
             rbcup1.Visible = False
+            rbcup1.Checked = False
         ElseIf rbcup2.Checked = True Then
             btnmedium.Text = water2
             rbcup2.Visible = False
+            rbcup2.Checked = False
         ElseIf rbcup3.Checked = True Then
             btnmedium.Text = water3
             rbcup3.Visible = False
+            rbcup3.Checked = False
         Else
             MsgBox("Please choose a cup first.")
         End If
@@ -198,12 +204,15 @@ onwards:
         If rbcup1.Checked = True Then
             btnsmallest.Text = water1
             rbcup1.Visible = False
+            rbcup1.Checked = False
         ElseIf rbcup2.Checked = True Then
             btnsmallest.Text = water2
             rbcup2.Visible = False
+            rbcup2.Checked = False
         ElseIf rbcup3.Checked = True Then
             btnsmallest.Text = water3
             rbcup3.Visible = False
+            rbcup3.Checked = False
         Else
             MsgBox("Please choose a cup first.")
         End If

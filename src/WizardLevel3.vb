@@ -210,18 +210,23 @@ Public Class WizardLevel3
         If rbcup1.Checked = True Then
             btnlargest.Text = water1
             rbcup1.Visible = False
+            rbcup1.Checked = False
         ElseIf rbcup2.Checked = True Then
             btnlargest.Text = water2
             rbcup2.Visible = False
+            rbcup2.Checked = False
         ElseIf rbcup3.Checked = True Then
             btnlargest.Text = water3
             rbcup3.Visible = False
+            rbcup3.Checked = False
         ElseIf rbcup4.Checked = True Then
             btnlargest.Text = water4
             rbcup4.Visible = False
+            rbcup4.Checked = False
         ElseIf rbcup5.Checked = True Then
             btnlargest.Text = water5
             rbcup5.Visible = False
+            rbcup5.Checked = False
         Else
             MsgBox("Please choose a cup first.")
         End If
@@ -231,18 +236,23 @@ Public Class WizardLevel3
         If rbcup1.Checked = True Then
             btnlarge.Text = water1
             rbcup1.Visible = False
+            rbcup1.Checked = False
         ElseIf rbcup2.Checked = True Then
             btnlarge.Text = water2
             rbcup2.Visible = False
+            rbcup2.Checked = False
         ElseIf rbcup3.Checked = True Then
             btnlarge.Text = water3
             rbcup3.Visible = False
+            rbcup3.Checked = False
         ElseIf rbcup4.Checked = True Then
             btnlarge.Text = water4
             rbcup4.Visible = False
+            rbcup4.Checked = False
         ElseIf rbcup5.Checked = True Then
             btnlarge.Text = water5
             rbcup5.Visible = False
+            rbcup5.Checked = False
         Else
             MsgBox("Please choose a cup first.")
         End If
@@ -252,18 +262,23 @@ Public Class WizardLevel3
         If rbcup1.Checked = True Then
             btnmedium.Text = water1
             rbcup1.Visible = False
+            rbcup1.Checked = False
         ElseIf rbcup2.Checked = True Then
             btnmedium.Text = water2
             rbcup2.Visible = False
+            rbcup2.Checked = False
         ElseIf rbcup3.Checked = True Then
             btnmedium.Text = water3
             rbcup3.Visible = False
+            rbcup3.Checked = False
         ElseIf rbcup4.Checked = True Then
             btnmedium.Text = water4
             rbcup4.Visible = False
+            rbcup4.Checked = False
         ElseIf rbcup5.Checked = True Then
             btnmedium.Text = water5
             rbcup5.Visible = False
+            rbcup5.Checked = False
         Else
             MsgBox("Please choose a cup first.")
         End If
@@ -273,18 +288,23 @@ Public Class WizardLevel3
         If rbcup1.Checked = True Then
             btnsmall.Text = water1
             rbcup1.Visible = False
+            rbcup1.Checked = False
         ElseIf rbcup2.Checked = True Then
             btnsmall.Text = water2
             rbcup2.Visible = False
+            rbcup2.Checked = False
         ElseIf rbcup3.Checked = True Then
             btnsmall.Text = water3
             rbcup3.Visible = False
+            rbcup3.Checked = False
         ElseIf rbcup4.Checked = True Then
             btnsmall.Text = water4
             rbcup4.Visible = False
+            rbcup4.Checked = False
         ElseIf rbcup5.Checked = True Then
             btnsmall.Text = water5
             rbcup5.Visible = False
+            rbcup5.Checked = False
         Else
             MsgBox("Please choose a cup first.")
         End If
@@ -294,18 +314,23 @@ Public Class WizardLevel3
         If rbcup1.Checked = True Then
             btnsmallest.Text = water1
             rbcup1.Visible = False
+            rbcup1.Checked = False
         ElseIf rbcup2.Checked = True Then
             btnsmallest.Text = water2
             rbcup2.Visible = False
+            rbcup2.Checked = False
         ElseIf rbcup3.Checked = True Then
             btnsmallest.Text = water3
             rbcup3.Visible = False
+            rbcup3.Checked = False
         ElseIf rbcup4.Checked = True Then
             btnsmallest.Text = water4
             rbcup4.Visible = False
+            rbcup4.Checked = False
         ElseIf rbcup5.Checked = True Then
             btnsmallest.Text = water5
             rbcup5.Visible = False
+            rbcup5.Checked = False
         Else
             MsgBox("Please choose a cup first.")
         End If

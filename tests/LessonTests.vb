@@ -88,6 +88,8 @@ Public Class LessonTests
         Assert.Equal({"GREAT WORK!"}, Messages(Sub() page.btncheck.PerformClick()))
         page.n2.Text = CStr(answer + 1)
         Assert.Equal({"Sorry, that was incorrect."}, Messages(Sub() page.btncheck.PerformClick()))
+        page.n2.Text = ""
+        Assert.Equal({"Sorry, that was incorrect."}, Messages(Sub() page.btncheck.PerformClick()))
         Assert.Equal({"Mixed -> Improper: denominator * whole number + numerator"}, Messages(Sub() page.Button1.PerformClick()))
     End Sub
 
@@ -111,6 +113,9 @@ Public Class LessonTests
             page.n2.Text = CStr(c.Item1(1))
             Assert.Equal({c.Item2}, Messages(Sub() page.btncheck.PerformClick()))
         Next
+        page.w2.Text = ""
+        page.n2.Text = "one"
+        Assert.Equal({"Sorry, that is incorrect."}, Messages(Sub() page.btncheck.PerformClick()))
         Assert.Equal({"Improper -> Mixed: whole number = numerator divided by denominator  AND new numerator = remainder of numerator divided by denominator"},
                      Messages(Sub() page.Button1.PerformClick()))
     End Sub
